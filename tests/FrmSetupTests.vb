@@ -16,7 +16,7 @@ Public Class FrmSetupTests
 
     <Test>
     Public Sub StartOpensSetup()
-        Assert.That(StartForm(),[Is].InstanceOf(Of Global.YourWanIP.FrmSetup))
+        Assert.That(StartForm(), [Is].InstanceOf(Of Global.YourWanIP.FrmSetup))
     End Sub
 
     <Test>
